@@ -8,8 +8,6 @@ Namespace Global.System.IO.Ports
     Public Class SerialPort
         Implements IDisposable
 
-        ''' <summary>The meter on COM1's line.</summary>
-        Public Shared Meter As New MBusMeter()
         Private Shared ReadOnly clock As Stopwatch = Stopwatch.StartNew()
         ''' <summary>Bytes on their way to the port, each with the time (ms) it arrives.</summary>
         Private ReadOnly incoming As New Queue(Of KeyValuePair(Of Double, Byte))
@@ -58,10 +56,11 @@ Namespace Global.System.IO.Ports
             Dim frame(count - 1) As Byte
             Array.Copy(buffer, offset, frame, 0, count)
             lineFree = Math.Max(lineFree, clock.Elapsed.TotalMilliseconds) + count * ByteTime()
-            If BaudRate <> Meter.BaudRate Then Return
-            Dim reply() As Byte = Meter.Receive(frame)
+            Dim meter As MBusMeter = MBusMeter.Current
+            If BaudRate <> meter.BaudRate Then Return
+            Dim reply() As Byte = meter.Receive(frame)
             If reply Is Nothing Then Return
-            Dim t As Double = lineFree + Meter.ResponseDelay
+            Dim t As Double = lineFree + meter.ResponseDelay
             SyncLock incoming
                 For Each b As Byte In reply
                     t += ByteTime()
@@ -120,6 +119,8 @@ Namespace Global.System.IO.Ports
     ''' answers its primary address and 254; 255 reaches it but is never answered.
     ''' </summary>
     Public Class MBusMeter
+        ''' <summary>The meter on COM1's line.</summary>
+        Public Shared Current As New MBusMeter()
         Public PrimaryAddress As Byte = 1
         Public BaudRate As Integer = 2400
         Public Identification As Integer = 12345678
