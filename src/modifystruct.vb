@@ -127,10 +127,12 @@ Public Class modifystruct
         End If
 
         MsgBox("Saved")
+        Me.Close()
         Me.Dispose()
     End Sub
 
     Private Sub Button2_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button2.Click
+        Me.Close()
         Me.Dispose()
         My.Forms.struttura.Activate()
     End Sub

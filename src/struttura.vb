@@ -9,6 +9,7 @@ Public Class struttura
         eseguicommad(sql)
         caricalingua(CInt(listbox2(0, annulla).Value.ToString))
         MsgBox("Language selected")
+        Me.Close()
         Me.Dispose()
     End Sub
 
@@ -76,6 +77,7 @@ Public Class struttura
     End Sub
 
     Private Sub Button2_Click(sender As System.Object, e As System.EventArgs) Handles Button2.Click
+        Me.Close()
         Me.Dispose()
     End Sub
 

@@ -45,7 +45,7 @@ Friend Module UI
                          answerer.Dispose()
                          done.Set()
                      End Sub)
-            done.Wait()
+            If Not done.Wait(TimeSpan.FromSeconds(120)) Then Throw New TimeoutException("Stuck; shown: " & String.Join(" | ", Shown) & " steps " & Steps.Count & " forms " & String.Join(";", Application.OpenForms.Cast(Of Form)().Select(Function(x) x.Name & x.Visible & x.Enabled & x.Modal & x.DialogResult.ToString() & pending.Contains(x))))
         End Using
         If failure IsNot Nothing Then failure.Throw()
     End Sub
@@ -60,6 +60,11 @@ Friend Module UI
         If ComPort.IsOpen Then ComPort.Close()
         Shown.Clear()
         Steps.Clear()
+        Return NewMain()
+    End Function
+
+    ''' <summary>Starts the main window again, as the next start of the program does.</summary>
+    Public Function NewMain() As TelvaTec
         Global.telvatec.My.MyProject.Forms.TelvaTec = Nothing
         Dim f As TelvaTec = Global.telvatec.My.MyProject.Forms.TelvaTec
         f.Show()
@@ -114,6 +119,8 @@ Friend Module UI
             label = f.GetType().GetField("msgbox_text", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).GetValue(f)
         End If
         Shown.Add(label.ToString())
+        answered.Add(f)
+        AddHandler f.VisibleChanged, AddressOf Forget
         Return Click(Buttons(f).First(Function(x) x.Text = text))
     End Function
 
@@ -129,6 +136,13 @@ Friend Module UI
         Return True
     End Function
     Private ReadOnly pending As New HashSet(Of Form)
+    ' Messages answered and not yet closed.
+    Private ReadOnly answered As New HashSet(Of Form)
+
+    Private Sub Forget(ByVal sender As Object, ByVal e As EventArgs)
+        answered.Remove(sender)
+        RemoveHandler CType(sender, Form).VisibleChanged, AddressOf Forget
+    End Sub
 
     Private Function Buttons(ByVal c As Control) As IEnumerable(Of Button)
         Return c.Controls.OfType(Of Button)().Concat(c.Controls.Cast(Of Control)().SelectMany(Function(x) Buttons(x)))
@@ -140,7 +154,7 @@ Friend Module UI
         busy = True
         Try
             For Each f As Form In Application.OpenForms.Cast(Of Form)().ToList()
-                If f.Visible AndAlso f.Modal AndAlso Not pending.Contains(f) Then
+                If f.Visible AndAlso f.Enabled AndAlso f.Modal AndAlso Not answered.Contains(f) AndAlso Not pending.Contains(f) Then
                     If Steps.Count > 0 AndAlso Steps.Peek()(f) Then
                         Steps.Dequeue()
                     ElseIf IsMessage(f) Then
