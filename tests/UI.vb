@@ -45,7 +45,7 @@ Friend Module UI
                          answerer.Dispose()
                          done.Set()
                      End Sub)
-            If Not done.Wait(TimeSpan.FromSeconds(120)) Then Throw New TimeoutException("Stuck; shown: " & String.Join(" | ", Shown) & " steps " & Steps.Count & " forms " & String.Join(";", Application.OpenForms.Cast(Of Form)().Select(Function(x) x.Name & x.Visible & x.Enabled & x.Modal & x.DialogResult.ToString() & pending.Contains(x))))
+            If Not done.Wait(TimeSpan.FromSeconds(120)) Then Throw New TimeoutException("Stuck; shown: " & String.Join(" | ", Shown))
         End Using
         If failure IsNot Nothing Then failure.Throw()
     End Sub
@@ -148,22 +148,15 @@ Friend Module UI
         Return c.Controls.OfType(Of Button)().Concat(c.Controls.Cast(Of Control)().SelectMany(Function(x) Buttons(x)))
     End Function
 
-    Private busy As Boolean
     Private Sub AnswerDialogs(ByVal sender As Object, ByVal e As EventArgs)
-        If busy Then Return
-        busy = True
-        Try
-            For Each f As Form In Application.OpenForms.Cast(Of Form)().ToList()
-                If f.Visible AndAlso f.Enabled AndAlso f.Modal AndAlso Not answered.Contains(f) AndAlso Not pending.Contains(f) Then
-                    If Steps.Count > 0 AndAlso Steps.Peek()(f) Then
-                        Steps.Dequeue()
-                    ElseIf IsMessage(f) Then
-                        Press(f, Buttons(f).Select(Function(b) b.Text).First(Function(t) t = "OK" OrElse t = "No"))
-                    End If
+        For Each f As Form In Application.OpenForms.Cast(Of Form)().ToList()
+            If f.Visible AndAlso f.Enabled AndAlso f.Modal AndAlso Not answered.Contains(f) AndAlso Not pending.Contains(f) Then
+                If Steps.Count > 0 AndAlso Steps.Peek()(f) Then
+                    Steps.Dequeue()
+                ElseIf IsMessage(f) Then
+                    Press(f, Buttons(f).Select(Function(b) b.Text).First(Function(t) t = "OK" OrElse t = "No"))
                 End If
-            Next
-        Finally
-            busy = False
-        End Try
+            End If
+        Next
     End Sub
 End Module
