@@ -23,15 +23,13 @@ Module Module1
     Public Event ErrorReceived As System.IO.Ports.SerialErrorReceivedEventHandler
 
     ''' <summary>
-    ''' Runs an action query and returns the rows affected. Any error is swallowed and 0 is
-    ''' returned, so 0 does not separate failure from no matching rows.
+    ''' Runs an action query and returns the rows affected. An error closes the connection and is
+    ''' passed on to the caller.
     ''' </summary>
     Public Function eseguicommad(ByVal commando As String) As Integer
         Dim cString2 As String
         Dim mrecord As Integer
-        ' GetFullPath(".") resolves against the current working directory, not the executable's
-        ' folder. So every query in this module depends on where the process was started.
-        Dim gfile As String = Path.GetFullPath(".")
+        Dim gfile As String = Application.StartupPath
         gfile = gfile + "\data\dati.mdb"
         Dim cn As OleDb.OleDbConnection
         cString2 = "Provider=Microsoft.Jet.OLEDB.4.0;Data Source=" + gfile + ""
@@ -45,19 +43,19 @@ Module Module1
             If cn.State = ConnectionState.Open Then
                 cn.Close()
             End If
+            Throw
         End Try
         Return mrecord
     End Function
     ''' <summary>
     ''' Columns 2 to 58 of the row fill testip(0) to testip(56), and the texts then go to the
     ''' TelvaTec controls. With no matching row the controls get whatever testip already held. With
-    ''' several rows, the last one wins. Each column must hold a string, because GetString fails on
-    ''' Null.
+    ''' several rows, the last one wins. A Null column gives an empty text.
     ''' </summary>
     Function caricalingua(ByVal idlingua As Integer) As Boolean
         Dim myDataReader2 As OleDb.OleDbDataReader
         Dim cString2 As String
-        Dim gfile As String = Path.GetFullPath(".")
+        Dim gfile As String = Application.StartupPath
         gfile = gfile + "\data\dati.mdb"
 
         cString2 = "Provider=Microsoft.Jet.OLEDB.4.0;Data Source=" + gfile + ""
@@ -68,7 +66,7 @@ Module Module1
         myDataReader2 = com1.ExecuteReader()
         While myDataReader2.Read()
             For i As Integer = 0 To 56
-                testip(i) = myDataReader2.GetString(i + 2)
+                testip(i) = myDataReader2.GetValue(i + 2).ToString
             Next
         End While
         myDataReader2.Close()
@@ -118,7 +116,7 @@ Module Module1
     Function leggidefault(ByVal id As Integer) As Integer
         Dim exId As Integer
         Dim myDataReader As OleDb.OleDbDataReader
-        Dim gfile As String = Path.GetFullPath(".")
+        Dim gfile As String = Application.StartupPath
         gfile = gfile + "\data\dati.mdb"
         Dim cString As String = "Provider=Microsoft.Jet.OLEDB.4.0;Data Source=" + gfile + ""
         Dim query As String = "select  * from datidefault"
@@ -144,7 +142,7 @@ Module Module1
     Function contarec(ByVal id As String, ByVal tabella As String) As Integer
         Dim exId As Integer
         Dim myDataReader As OleDb.OleDbDataReader
-        Dim gfile As String = Path.GetFullPath(".")
+        Dim gfile As String = Application.StartupPath
         gfile = gfile + "\data\dati.mdb"
         Dim cString As String = "Provider=Microsoft.Jet.OLEDB.4.0;Data Source=" + gfile + ""
         Dim query As String = "select  count(" & id & ") from " & tabella & ""
@@ -162,12 +160,12 @@ Module Module1
         Return exId
     End Function
     ''' <summary>
-    ''' On an empty table max gives Null. ToString turns it into "", and CInt then throws.
+    ''' On an empty table max gives Null, and the result is 0.
     ''' </summary>
     Function maxrec(ByVal id As String, ByVal tabella As String) As Integer
         Dim exId As Integer
         Dim myDataReader As OleDb.OleDbDataReader
-        Dim gfile As String = Path.GetFullPath(".")
+        Dim gfile As String = Application.StartupPath
         gfile = gfile + "\data\dati.mdb"
         Dim cString As String = "Provider=Microsoft.Jet.OLEDB.4.0;Data Source=" + gfile + ""
         Dim query As String = "select  max(" & id & ") from " & tabella & ""
@@ -177,7 +175,7 @@ Module Module1
         myDataReader = com.ExecuteReader()
 
         While myDataReader.Read()
-            exId = CInt(myDataReader.GetValue(0).ToString)
+            If Not IsDBNull(myDataReader.GetValue(0)) Then exId = CInt(myDataReader.GetValue(0).ToString)
         End While
         myDataReader.Close()
         objDB.Close()
@@ -187,7 +185,7 @@ Module Module1
     Function contarec2(ByVal id As String, ByVal tabella As String, ByVal cond As String) As Integer
         Dim exId As Integer
         Dim myDataReader As OleDb.OleDbDataReader
-        Dim gfile As String = Path.GetFullPath(".")
+        Dim gfile As String = Application.StartupPath
         gfile = gfile + "\data\dati.mdb"
         Dim cString As String = "Provider=Microsoft.Jet.OLEDB.4.0;Data Source=" + gfile + ""
         Dim query As String = "select  count(" & id & ") from " & tabella & " where " & cond & ""
@@ -210,7 +208,7 @@ Module Module1
     ''' </summary>
     Function caricacom() As Boolean
         Dim myDataReader As OleDb.OleDbDataReader
-        Dim gfile As String = Path.GetFullPath(".")
+        Dim gfile As String = Application.StartupPath
         gfile = gfile + "\data\dati.mdb"
         Dim cString As String = "Provider=Microsoft.Jet.OLEDB.4.0;Data Source=" & gfile & ";Persist Security Info=False"
         Dim query As String = "select  * from connessione where id =100"
@@ -399,7 +397,7 @@ Module Module2
             ' Win32 DCB parity codes are 0 none, 1 odd, 2 even, 3 mark, 4 space.
             dcbCommPort.Parity = 2 'set the parity
             ' Win32 DCB stop-bit codes are 0 = one, 1 = one and a half, 2 = two.
-            dcbCommPort.StopBits = 1 'set the stopbits
+            dcbCommPort.StopBits = ONESTOPBIT 'set the stopbits
 
             'Update the port by setting the control settings
             'to those in the DCB structure

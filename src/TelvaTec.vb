@@ -270,7 +270,7 @@ Public Class TelvaTec
                         strg = strg & Trim(Hex(mmsgrx(i)).PadLeft(2, "0").PadRight(3, " ").ToString) & " "
                     Next
                     addriga("Rx: " & strg)
-                    If nread > 1 And mmsgrx(0) = &H3F Then
+                    If nread > 1 Or mmsgrx(0) = &H3F Then
                         attesa.Visible = False
                         chiudiporte()
                         Me.Cursor = Cursors.Arrow

@@ -5,7 +5,7 @@ Public Class modifystruct
     Private Sub modifystruct_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         Dim strconntest As String
         Dim connesistema As OleDbConnection
-        Dim md As String = System.IO.Path.GetFullPath(".").ToString()
+        Dim md As String = Application.StartupPath
         md &= "\data\dati.mdb"
         Dim strsql As String
         Dim ctr As Control
@@ -69,7 +69,7 @@ Public Class modifystruct
         Dim ctr As Control
         Dim j As Integer
 
-        mdbPercorso = System.IO.Path.GetFullPath(".")
+        mdbPercorso = Application.StartupPath
         mdbPercorso &= "\data\dati.mdb"
         ' This must run before the SQL is built, so empty fields are saved with the default label
         ' text and never as empty strings.

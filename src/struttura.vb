@@ -26,9 +26,7 @@ Public Class struttura
         Dim comando As OleDbCommand
         Dim connessione As OleDbConnection
         Dim stringaconnessione As String
-        ' The database path is built from the current working directory, not the executable's
-        ' folder.
-        Dim path As String = System.IO.Path.GetFullPath(".")
+        Dim path As String = Application.StartupPath
         path &= "\data\dati.mdb"
         Dim reader As OleDbDataReader
         Dim sql As String
@@ -85,7 +83,7 @@ Public Class struttura
         Try
             modifystruct.ShowDialog()
         Catch ex As Exception
-
+            MsgBox(ex.Message)
         End Try
 
     End Sub

@@ -59,10 +59,6 @@ Namespace Global.System.Data.OleDb
             Return reader.Read()
         End Function
 
-        Public Function GetString(ByVal i As Integer) As String
-            Return reader.GetString(i)
-        End Function
-
         Public Function GetValue(ByVal i As Integer) As Object
             Return reader.GetValue(i)
         End Function

@@ -155,7 +155,7 @@ Public Class LanguageTests
                 Assert.Equal(0, maxrec("id", "struttura"))
                 Assert.Equal(1, eseguicommad("update datidefault set lingua =5 where id =0"))
                 Assert.Equal(5, leggidefault(1))
-                Assert.Equal(0, eseguicommad("update nowhere set lingua =5"))
+                Assert.ThrowsAny(Of Exception)(Function() eseguicommad("update nowhere set lingua =5"))
                 AddLanguage(7, "Seven", "7")
                 Assert.Equal(7, maxrec("id", "struttura"))
             End Sub)

@@ -12,7 +12,7 @@ Public Class StartTests
     End Class
 
     <Fact>
-    Public Sub StartShowsTheSplashThenTheMainWindowWithTheEnglishTexts()
+    Public Sub StartFromAnotherFolderShowsTheSplashThenTheMainWindowWithTheEnglishTexts()
         Run(Sub()
                 Fresh()
                 Global.telvatec.My.MyProject.Forms.TelvaTec = Nothing

@@ -50,11 +50,11 @@ Friend Module UI
         If failure IsNot Nothing Then failure.Throw()
     End Sub
 
-    ''' <summary>A new database in a new working folder, a new meter and a new main window.</summary>
+    ''' <summary>A new database beside the program, started from another folder, a new meter and a new main window.</summary>
     Public Function Fresh() As TelvaTec
-        Dim folder As String = Path.Combine(Path.GetTempPath(), Path.GetRandomFileName())
-        Directory.CreateDirectory(Path.Combine(folder, "data"))
-        Environment.CurrentDirectory = folder
+        Directory.CreateDirectory(Path.Combine(Application.StartupPath, "data"))
+        File.Delete(Path.Combine(Application.StartupPath, "data", "dati.mdb"))
+        Environment.CurrentDirectory = Path.GetTempPath()
         eseguicommad(File.ReadAllText(Path.Combine(AppDomain.CurrentDomain.BaseDirectory, "dati.sql")))
         IO.Ports.MBusMeter.Current = New IO.Ports.MBusMeter()
         If ComPort.IsOpen Then ComPort.Close()
