@@ -370,7 +370,6 @@ Module Module2
         dcbCommPort.EofChar = 0
         dcbCommPort.XoffLimit = Convert.ToInt16(1024)
         dcbCommPort.XonLimit = Convert.ToInt16(1024)
-        Dim asciiEncoding As System.Text.ASCIIEncoding = New System.Text.ASCIIEncoding()
         ' Share mode 0 asks for exclusive access, so opening fails while ComPort or another
         ' program holds the port open.
         Try

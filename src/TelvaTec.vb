@@ -45,7 +45,6 @@ Public Class TelvaTec
     Public Sub New()
         InitializeComponent()
         portacom.Items.Clear()
-        Dim stampante2 As New System.IO.Ports.SerialPort
         Dim porta() As String = System.IO.Ports.SerialPort.GetPortNames()
         Dim indice As Integer
         For indice = 0 To porta.Length - 1
@@ -514,10 +513,8 @@ Public Class TelvaTec
     ''' its change event, which refills um1/um2 from umisura.
     ''' </summary>
     Private Sub inizia()
-        Dim a As String = ""
         indp1.Text = "0"
         tlettura1.SelectedIndex = 5
-        a = ""
         ms1.Value = 1
         md1.Value = 1
         ms2.Value = 1
@@ -884,7 +881,7 @@ Public Class TelvaTec
     ''' 37-40 multipliers, 41 checksum, 42 stop.
     ''' </summary>
     Private Function caricamsgb() As Byte()
-        Dim ss1(4), ss2(4), ss3(4) As String
+        Dim ss1(), ss2(), ss3() As String
         Dim mmssg() As Byte
         Dim pindp1 As String
         ' Configuration-only writes send 255 in the primary-address byte.
@@ -937,9 +934,7 @@ Public Class TelvaTec
     Private Function caricabcd(ByVal binario As String) As String()
         Dim s1 As String
         Dim p2(4) As String
-        s1 = ""
-        Dim y As Integer = binario.Length
-        s1 = s1 & "00000000" & binario
+        s1 = "00000000" & binario
         s1 = s1.Substring(s1.Length - 8, 8)
         p2(0) = bcd(s1.Substring(6, 2))
         p2(1) = bcd(s1.Substring(4, 2))
@@ -1107,10 +1102,8 @@ Public Class TelvaTec
         Me.Cursor = Cursors.Arrow
     End Sub
     Private Function checkporte() As Boolean
-        Dim stampante2 As System.IO.Ports.SerialPort
         Dim porta() As String
         Dim resp As Boolean = False
-        stampante2 = New System.IO.Ports.SerialPort
         porta = System.IO.Ports.SerialPort.GetPortNames()
         If porta.Count > 0 Then
             For h As Integer = 0 To porta.Length - 1
@@ -1183,9 +1176,7 @@ Public Class TelvaTec
     ''' </summary>
     Private Sub Timer2_Tick(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Timer2.Tick
         Try
-            Dim A_Byte As Byte
-            A_Byte = ComPort.ReadByte()
-            letturac(a) = A_Byte
+            letturac(a) = ComPort.ReadByte()
             strg2 = strg2 & Trim(Hex(letturac(a)).PadLeft(2, "0").PadRight(3, " ").ToString) & " "
             If a > 0 Then
                 If a = letturac(1) + 5 Then
@@ -1345,9 +1336,7 @@ Public Class TelvaTec
     End Sub
     Private Sub rfrsh_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles rfrsh.Click
         portacom.Items.Clear()
-        Dim stampante2 As System.IO.Ports.SerialPort
         Dim porta() As String
-        stampante2 = New System.IO.Ports.SerialPort
         porta = System.IO.Ports.SerialPort.GetPortNames()
         For i As Integer = 0 To porta.Length - 1
             portacom.Items.Add(porta(i))

@@ -64,7 +64,6 @@ Public Class modifystruct
         End If
 
         Dim frasesql As String
-        Dim connestring As String
         Dim mdbPercorso As String
         Dim ctr As Control
         Dim j As Integer
@@ -76,7 +75,6 @@ Public Class modifystruct
         controllotesto()
         If idlingua.Text <> "" Then
             frasesql = "update struttura set "
-            connestring = "Provider=Microsoft.Jet.OLEDB.4.0;Data Source=" & mdbPercorso & ";Persist Security Info=False"
 
             ' Single quotes are doubled so the text stays inside the SQL literal.
             frasesql &= "lingua ='" & lingua.Text.Replace("'", "''") & "', "
@@ -95,7 +93,6 @@ Public Class modifystruct
             frasesql &= " where id=" & CInt(idlingua.Text).ToString
         Else
             frasesql = "insert into struttura (id, lingua, "
-            connestring = "Provider=Microsoft.Jet.OLEDB.4.0;Data Source=" & mdbPercorso & ";Persist Security Info=False"
             For t = 0 To 59
                 frasesql &= "trad" & (t + 1).ToString
                 If t <> 59 Then

@@ -99,7 +99,6 @@ Public Class test
         portacom.Items.Clear()
 
 
-        Dim PortN As New SerialPort
         Dim i As Integer
 
         Dim sPorts() As String = SerialPort.GetPortNames
