@@ -368,8 +368,8 @@ Module Module2
         ' set before that call do not reach SetCommState.
         Dim dcbCommPort As DCB
         dcbCommPort.EofChar = 0
-        dcbCommPort.XoffLimit = Convert.ToInt16(1024)
-        dcbCommPort.XonLimit = Convert.ToInt16(1024)
+        dcbCommPort.XoffLimit = 1024
+        dcbCommPort.XonLimit = 1024
         ' Share mode 0 asks for exclusive access, so opening fails while ComPort or another
         ' program holds the port open.
         Try

@@ -92,7 +92,7 @@ Public Class TelvaTec
                     ComPort.Write(mmssg, 0, 5)
                     bar1.Value = 25
                     For i As Integer = 0 To mmssg.Length - 1
-                        strg = strg & Trim(Hex(mmssg(i)).PadLeft(2, "0").PadRight(3, " ").ToString) & "  "
+                        strg = strg & Hex(mmssg(i)).PadLeft(2, "0") & "  "
                     Next
                     addriga("Tx: " & strg)
                     attivita = 2
@@ -150,7 +150,7 @@ Public Class TelvaTec
                     Timer1.Stop()
                     nread = ComPort.Read(mmsgf, 0, bread)
                     For i As Integer = 0 To nread - 1
-                        strgf = strgf & Trim(Hex(mmsgf(i)).PadLeft(2, "0").PadRight(3, " ").ToString) & " "
+                        strgf = strgf & Hex(mmsgf(i)).PadLeft(2, "0") & " "
                     Next
                     addriga("Rx: " & strgf)
                     ' A lone 0xE5 is the acknowledge. More than one byte, or 0x3F, counts as a
@@ -210,7 +210,7 @@ Public Class TelvaTec
                     mmssg(3) = checksum1(mmssg, 1, 2)
                     ComPort.Write(mmssg, 0, 5)
                     For i As Integer = 0 To mmssg.Length - 1
-                        strg = strg & Trim(Hex(mmssg(i)).PadLeft(2, "0").PadRight(3, " ").ToString) & "  "
+                        strg = strg & Hex(mmssg(i)).PadLeft(2, "0") & "  "
                     Next
                     addriga("Tx: " & strg)
                     attivita = 4
@@ -246,7 +246,7 @@ Public Class TelvaTec
                     ComPort.Write(mmssg, 0, 5)
                     bar1.Value = 25
                     For i As Integer = 0 To mmssg.Length - 1
-                        strg = strg & Trim(Hex(mmssg(i)).PadLeft(2, "0").PadRight(3, " ").ToString) & "  "
+                        strg = strg & Hex(mmssg(i)).PadLeft(2, "0") & "  "
                     Next
                     addriga("Tx: " & strg)
                     attivita = 6
@@ -266,7 +266,7 @@ Public Class TelvaTec
                     Timer1.Stop()
                     nread = ComPort.Read(mmsgrx, 0, bread)
                     For i As Integer = 0 To nread - 1
-                        strg = strg & Trim(Hex(mmsgrx(i)).PadLeft(2, "0").PadRight(3, " ").ToString) & " "
+                        strg = strg & Hex(mmsgrx(i)).PadLeft(2, "0") & " "
                     Next
                     addriga("Rx: " & strg)
                     If nread > 1 Or mmsgrx(0) = &H3F Then
@@ -313,7 +313,7 @@ Public Class TelvaTec
                     ' bytes, checksum and stop.
                     ComPort.Write(mmssg, 0, 43)
                     For i As Integer = 0 To mmssg.Length - 1
-                        strg = strg & Trim(Hex(mmssg(i)).PadLeft(2, "0").PadRight(3, " ").ToString) & "  "
+                        strg = strg & Hex(mmssg(i)).PadLeft(2, "0") & "  "
                     Next
                     addriga("Tx: " & strg)
                     ' Address 255 gets no reply, so the write is reported done right after
@@ -348,7 +348,7 @@ Public Class TelvaTec
                 If bread > 0 Then
                     nread = ComPort.Read(mmsgf, 0, bread)
                     For i As Integer = 0 To bread - 1
-                        strgf = strgf & Trim(Hex(mmsgf(i)).PadLeft(2, "0").PadRight(3, " ").ToString) & " "
+                        strgf = strgf & Hex(mmsgf(i)).PadLeft(2, "0") & " "
                     Next
                     addriga("Rx: " & strgf)
                     If mmsgf(0) = &HE5 Then
@@ -402,7 +402,7 @@ Public Class TelvaTec
                         ComPort.Write(mmssg, 0, 9)
                     End If
                     For i As Integer = 0 To mmssg.Length - 1
-                        strg = strg & Trim(Hex(mmssg(i)).PadLeft(2, "0").PadRight(3, " ").ToString) & "  "
+                        strg = strg & Hex(mmssg(i)).PadLeft(2, "0") & "  "
                     Next
                     addriga("Tx: " & strg)
                     If CInt(Trim(address.Text)) = 255 Then
@@ -437,7 +437,7 @@ Public Class TelvaTec
                 If bread > 0 Then
                     nread = ComPort.Read(mmsgf, 0, bread)
                     For i As Integer = 0 To bread - 1
-                        strgf = strgf & Trim(Hex(mmsgf(i)).PadLeft(2, "0").PadRight(3, " ").ToString) & " "
+                        strgf = strgf & Hex(mmsgf(i)).PadLeft(2, "0") & " "
                     Next
                     addriga("Rx: " & strgf)
                     If mmsgf(0) = &HE5 Then
@@ -481,7 +481,7 @@ Public Class TelvaTec
         For i As Integer = da To a
             cs = cs + mmssg(i)
         Next
-        s3 = Trim(Hex(cs).PadLeft(2, "0").PadRight(3, " ").ToString)
+        s3 = Hex(cs).PadLeft(2, "0")
         s3 = s3.Substring(s3.Length - 2, 2)
         checksum1 = Convert.ToInt32(s3, 16)
     End Function
@@ -532,16 +532,16 @@ Public Class TelvaTec
         indp1.Text = letturac(5).ToString
         ' Bytes arrive least significant first, and prepending puts byte 10's digits leftmost.
         For i As Integer = 7 To 10
-            somma = rbcd(letturac(i).ToString).ToString & somma
+            somma = rbcd(letturac(i).ToString) & somma
         Next
         Ids1.Text = somma
         manufact.Text = cccs(letturac(11).ToString, letturac(12).ToString)
-        generation.Text = "0x" & Trim(Hex(letturac(13)).PadLeft(2, "0").PadRight(3, " ").ToString)
+        generation.Text = "0x" & Hex(letturac(13)).PadLeft(2, "0")
         ' Medium must be set before the unit lookups below, because its change event rebuilds
         ' column 4 of umisura and both unit lists. List index = medium code − 2, so code 7 gives
         ' index 5, Water.
-        tlettura1.SelectedIndex = CInt(letturac(14).ToString) - 2
-        counter1.Text = CInt(letturac(15).ToString).ToString
+        tlettura1.SelectedIndex = letturac(14) - 2
+        counter1.Text = letturac(15).ToString
         ' Character 5 of the MSB-first string is bit 2 (value 4). Status 0x04 gives "00000100".
         If (cnumero2(letturac(16))).Substring(5, 1) = "1" Then
             busstate.ForeColor = Color.DarkRed
@@ -551,7 +551,7 @@ Public Class TelvaTec
             busstate.Text = "OK"
         End If
 
-        stringa_vif = cnumero2(CInt(letturac(21).ToString))
+        stringa_vif = cnumero2(letturac(21))
         For i As Integer = 0 To 33
             If umisura(i, 0) = stringa_vif Then
                 Try
@@ -564,10 +564,10 @@ Public Class TelvaTec
         Next
         somma = ""
         For i As Integer = 22 To 25
-            somma = rbcd(letturac(i).ToString).ToString & somma
+            somma = rbcd(letturac(i).ToString) & somma
         Next
         contatore1.Text = somma
-        stringa_vif = cnumero2(CInt(letturac(29).ToString))
+        stringa_vif = cnumero2(letturac(29))
         For i As Integer = 0 To 33
             If umisura(i, 0) = stringa_vif Then
                 Try
@@ -578,7 +578,7 @@ Public Class TelvaTec
         Next
         somma = ""
         For i As Integer = 30 To 33
-            somma = rbcd(letturac(i).ToString).ToString & somma
+            somma = rbcd(letturac(i).ToString) & somma
         Next
         ' A multiplier byte of 0 is below the controls' minimum of 1 and throws. All four then
         ' fall back to 1.
@@ -616,7 +616,7 @@ Public Class TelvaTec
         a1 = "000" & strw.Substring(1, 5)
         b1 = "000" & strw.Substring(6, 5)
         c1 = "000" & strw.Substring(11, 5)
-        Return Chr(Convert.ToByte(a1, 2) + 64) & Chr(Convert.ToByte(b1, 2) + 64) & Chr(Convert.ToByte(c1, 2) + 64).ToString()
+        Return Chr(Convert.ToByte(a1, 2) + 64) & Chr(Convert.ToByte(b1, 2) + 64) & Chr(Convert.ToByte(c1, 2) + 64)
     End Function
     ''' <summary>
     ''' 8-bit string of the low byte of numero, least significant bit first: 0x13 gives "11001000".
@@ -895,7 +895,7 @@ Public Class TelvaTec
         ' defaults to 0x13, the "1 l" row.
         If um1.SelectedIndex > -1 Then
             For j = 0 To 33
-                If umisura(j, 4) = (um1.SelectedIndex).ToString Then
+                If umisura(j, 4) = um1.SelectedIndex.ToString Then
                     vfc1 = Convert.ToInt16(umisura(j, 0), 2)
                 End If
             Next
@@ -918,11 +918,11 @@ Public Class TelvaTec
 
         ' Bytes 5 and 37-41 are replaced below. The checksum covers bytes 4-40.
         mmssg = {&H68, &H25, &H25, &H68, &H53, &HFE, &H51, 1, &H7A, pindp1, 7, &H79, ss1(0), ss1(1), ss1(2), ss1(3), &HFF, &HFF, &HFF, tlettura1.SelectedIndex + 2, &H8C, &H40, vfc1, ss2(0), ss2(1), ss2(2), ss2(3), &H8C, &H80, &H40, vfc2, ss3(0), ss3(1), ss3(2), ss3(3), &HF, &HA0, 0, 0, 0, 0, &HF4, &H16}
-        mmssg(5) = address.Value.ToString
-        mmssg(37) = ms1.Value.ToString
-        mmssg(38) = md1.Value.ToString
-        mmssg(39) = ms2.Value.ToString
-        mmssg(40) = md2.Value.ToString
+        mmssg(5) = address.Value
+        mmssg(37) = ms1.Value
+        mmssg(38) = md1.Value
+        mmssg(39) = ms2.Value
+        mmssg(40) = md2.Value
         mmssg(41) = checksum1(mmssg, 4, (mmssg.Length - 3))
         Return mmssg
     End Function
@@ -1177,7 +1177,7 @@ Public Class TelvaTec
     Private Sub Timer2_Tick(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Timer2.Tick
         Try
             letturac(a) = ComPort.ReadByte()
-            strg2 = strg2 & Trim(Hex(letturac(a)).PadLeft(2, "0").PadRight(3, " ").ToString) & " "
+            strg2 = strg2 & Hex(letturac(a)).PadLeft(2, "0") & " "
             If a > 0 Then
                 If a = letturac(1) + 5 Then
                     Timer2.Stop()

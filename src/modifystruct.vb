@@ -142,7 +142,7 @@ Public Class modifystruct
             ' Only fully empty fields are filled. Text made only of spaces is kept as it is.
             If testocontrollato.Text = "" Then
                 lcontrollato = Me.pdt.Controls.Find("ltab" & t.ToString, False)(0)
-                testocontrollato.Text = Trim(lcontrollato.Text).ToString
+                testocontrollato.Text = Trim(lcontrollato.Text)
             End If
         Next
         Return True

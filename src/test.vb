@@ -79,7 +79,7 @@ Public Class test
         If Len(ldata) <> 0 Then
             ' Expects exactly dd/mm/yyyy, so "24/11/2010" gives 20101124; a shorter non-empty
             ' string throws.
-            pdata = "" & ldata.Substring(6, 4) & ldata.Substring(3, 2) & ldata.Substring(0, 2) 'converte la forma data gg/mm/yyyy in yyyymmdd example: 20101124
+            pdata = ldata.Substring(6, 4) & ldata.Substring(3, 2) & ldata.Substring(0, 2) 'converte la forma data gg/mm/yyyy in yyyymmdd example: 20101124
         Else
             Return 0
         End If
