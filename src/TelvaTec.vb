@@ -850,7 +850,7 @@ Public Class TelvaTec
     End Sub
 
     Private Sub contatore1_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs)
-        If (e.KeyChar >= "0" And e.KeyChar <= "9") Or (Asc(e.KeyChar) = 8) Then
+        If (e.KeyChar >= "0" And e.KeyChar <= "9") Or (e.KeyChar = ControlChars.Back) Then
             e.Handled = False
         Else
             e.Handled = True
@@ -858,7 +858,7 @@ Public Class TelvaTec
 
     End Sub
     Private Sub cotatore2_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs)
-        If (e.KeyChar >= "0" And e.KeyChar <= "9") Or (Asc(e.KeyChar) = 8) Then
+        If (e.KeyChar >= "0" And e.KeyChar <= "9") Or (e.KeyChar = ControlChars.Back) Then
             e.Handled = False
         Else
             e.Handled = True
@@ -1320,8 +1320,7 @@ Public Class TelvaTec
     Private Sub copy1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles copy1.Click
         Dim a As String = ""
         Dim o As Integer
-        If ListBox1.Items.Count = 0 Then
-        Else
+        If ListBox1.Items.Count > 0 Then
             For o = 0 To ListBox1.Items.Count - 1
                 a = a & ListBox1.Items(o).ToString & vbNewLine
             Next
