@@ -4,7 +4,7 @@ Imports System.IO
 Imports System
 Imports System.Data
 Imports System.Runtime.InteropServices
-Module Module1
+Module Codevar
     Public ComPort As New System.IO.Ports.SerialPort()
     Public porta As String
     Public baud As String
@@ -27,13 +27,13 @@ Module Module1
     ''' passed on to the caller.
     ''' </summary>
     Public Function eseguicommad(ByVal commando As String) As Integer
-        Dim cString2 As String
+        Dim cString As String
         Dim mrecord As Integer
         Dim gfile As String = Application.StartupPath
         gfile = gfile + "\data\dati.mdb"
         Dim cn As OleDb.OleDbConnection
-        cString2 = "Provider=Microsoft.Jet.OLEDB.4.0;Data Source=" + gfile + ""
-        cn = New OleDb.OleDbConnection(cString2)
+        cString = "Provider=Microsoft.Jet.OLEDB.4.0;Data Source=" + gfile + ""
+        cn = New OleDb.OleDbConnection(cString)
         Try
             cn.Open()
             Dim nquery As New OleDb.OleDbCommand(commando, cn)
@@ -53,24 +53,24 @@ Module Module1
     ''' several rows, the last one wins. A Null column gives an empty text.
     ''' </summary>
     Function caricalingua(ByVal idlingua As Integer) As Boolean
-        Dim myDataReader2 As OleDb.OleDbDataReader
-        Dim cString2 As String
+        Dim myDataReader As OleDb.OleDbDataReader
+        Dim cString As String
         Dim gfile As String = Application.StartupPath
         gfile = gfile + "\data\dati.mdb"
 
-        cString2 = "Provider=Microsoft.Jet.OLEDB.4.0;Data Source=" + gfile + ""
+        cString = "Provider=Microsoft.Jet.OLEDB.4.0;Data Source=" + gfile + ""
         Dim cquery As String = "select  * from struttura where id=  " & idlingua.ToString & ""
-        Dim objDB2 As New OleDb.OleDbConnection(cString2)
-        objDB2.Open()
-        Dim com1 As New OleDb.OleDbCommand(cquery, objDB2)
-        myDataReader2 = com1.ExecuteReader()
-        While myDataReader2.Read()
+        Dim objDB As New OleDb.OleDbConnection(cString)
+        objDB.Open()
+        Dim com As New OleDb.OleDbCommand(cquery, objDB)
+        myDataReader = com.ExecuteReader()
+        While myDataReader.Read()
             For i As Integer = 0 To 56
-                testip(i) = myDataReader2.GetValue(i + 2).ToString
+                testip(i) = myDataReader.GetValue(i + 2).ToString
             Next
         End While
-        myDataReader2.Close()
-        objDB2.Close()
+        myDataReader.Close()
+        objDB.Close()
         TelvaTec.et1.Text = testip(0)
         TelvaTec.et2.Text = testip(1)
         TelvaTec.et3.Text = testip(2)
@@ -344,7 +344,7 @@ Friend Class CommException
         MyBase.New(Reason)
     End Sub
 End Class
-Module Module2
+Module Win32Serial
     ''' <summary>
     ''' As an Integer this literal is negative. CreateFile only uses its bit pattern.
     ''' </summary>
@@ -360,7 +360,7 @@ Module Module2
     ''' the console, and the caller gets no result either way.
     ''' </summary>
     Public Sub confport()
-        Dim HadError As Boolean
+        Dim Succeeded As Boolean
 
         Dim handle As IntPtr
 
@@ -383,9 +383,9 @@ Module Module2
 
             'Retrieve the current control settings, this will
             'fill the DCB structure
-            HadError = GetCommState(handle, dcbCommPort)
+            Succeeded = GetCommState(handle, dcbCommPort)
             'Was the call successful?
-            If HadError = False Then
+            If Succeeded = False Then
                 Throw New CommException("Unable to retrieve the current control settings")
             End If
 
@@ -401,12 +401,12 @@ Module Module2
             'Update the port by setting the control settings
             'to those in the DCB structure
             Try
-                HadError = SetCommState(handle, dcbCommPort)
+                Succeeded = SetCommState(handle, dcbCommPort)
                 'Was the call successful?
             Catch ex As Exception
 
             End Try
-            If HadError = False Then
+            If Succeeded = False Then
                 Throw New CommException("Unable to reconfigure COM1")
             End If
 
@@ -415,8 +415,8 @@ Module Module2
             Console.WriteLine(ex.Message)
         Finally
             'Now close the handle
-            HadError = CloseHandle(handle)
-            If HadError = False Then
+            Succeeded = CloseHandle(handle)
+            If Succeeded = False Then
                 Console.WriteLine("Unable to release handle to COM1")
             End If
         End Try

@@ -34,7 +34,7 @@ Public Class TelvaTec
     ''' <summary>
     ''' Write position of the next byte in letturac while Timer2 collects a reply.
     ''' </summary>
-    Dim a As Integer
+    Dim posizione As Integer
     Dim strg2 As String = ""
     ''' <summary>
     ''' Which button started the write: 0 full write, 1 configuration only (primary address field
@@ -231,7 +231,7 @@ Public Class TelvaTec
             If attivita = 4 Then
                 Timer1.Stop()
                 strg2 = ""
-                a = 0
+                posizione = 0
                 ComPort.DiscardInBuffer()
                 Timer2.Start()
             End If
@@ -857,7 +857,7 @@ Public Class TelvaTec
         End If
 
     End Sub
-    Private Sub cotatore2_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs)
+    Private Sub contatore2_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs)
         If (e.KeyChar >= "0" And e.KeyChar <= "9") Or (e.KeyChar = ControlChars.Back) Then
             e.Handled = False
         Else
@@ -865,7 +865,7 @@ Public Class TelvaTec
         End If
 
     End Sub
-    Private Sub Button3_Click_1(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles copy2.Click
+    Private Sub copy2_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles copy2.Click
         Dim a As String = ""
         Dim o As Integer
         If ListBox1.SelectedIndices.Count > 0 Then
@@ -1176,15 +1176,15 @@ Public Class TelvaTec
     ''' </summary>
     Private Sub Timer2_Tick(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Timer2.Tick
         Try
-            letturac(a) = ComPort.ReadByte()
-            strg2 = strg2 & Hex(letturac(a)).PadLeft(2, "0") & " "
-            If a > 0 Then
-                If a = letturac(1) + 5 Then
+            letturac(posizione) = ComPort.ReadByte()
+            strg2 = strg2 & Hex(letturac(posizione)).PadLeft(2, "0") & " "
+            If posizione > 0 Then
+                If posizione = letturac(1) + 5 Then
                     Timer2.Stop()
                     ' Accepted only when both length bytes match, the control byte is 0x08 and the
-                    ' checksum over bytes 4 to a − 2 agrees. Otherwise the request is repeated
-                    ' from step 3.
-                    If a > 3 And letturac(a - 1) = checksum1(letturac, 4, a - 2) And letturac(1) = letturac(2) And letturac(4) = 8 Then
+                    ' checksum over bytes 4 to posizione − 2 agrees. Otherwise the request is
+                    ' repeated from step 3.
+                    If posizione > 3 And letturac(posizione - 1) = checksum1(letturac, 4, posizione - 2) And letturac(1) = letturac(2) And letturac(4) = 8 Then
                         addriga("Rx: " & strg2)
                         caricaconf2()
                         Me.Cursor = Cursors.Arrow
@@ -1207,10 +1207,10 @@ Public Class TelvaTec
                         Timer1.Start()
                     End If
                 Else
-                    a = a + 1
+                    posizione = posizione + 1
                 End If
             Else
-                a = a + 1
+                posizione = posizione + 1
             End If
         Catch ex As Exception
             ' A read timeout or error logs what arrived and requests again from step 3, whose
@@ -1353,7 +1353,7 @@ Public Class TelvaTec
     ''' <summary>
     ''' Same as writet but with onlyconf 1, so the data frame carries 255 as the primary address.
     ''' </summary>
-    Private Sub Button2_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles writec.Click
+    Private Sub writec_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles writec.Click
         onlyconf = 1
         Dim uscita As Integer = 1
         If address.Text = "" Then
@@ -1411,7 +1411,7 @@ Public Class TelvaTec
     ''' column 4. Medium code = SelectedIndex + 2 selects the mask character. For Water (index 5,
     ''' code 7), Volume rows have "1" there and Energy rows "0".
     ''' </summary>
-    Private Sub tlettura1_SelectedIndexChanged_1(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles tlettura1.SelectedIndexChanged
+    Private Sub tlettura1_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles tlettura1.SelectedIndexChanged
         um1.Items.Clear()
         um2.Items.Clear()
         For j = 0 To 33

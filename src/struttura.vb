@@ -4,10 +4,10 @@ Public Class struttura
     Private Sub okp_Click(sender As System.Object, e As System.EventArgs) Handles okp.Click
         ' Column 0 of the current row holds the language id; it is stored as the default in the
         ' datidefault row with id 0.
-        Dim annulla As Integer = listbox2.CurrentCell.RowIndex
-        Dim sql As String = "update datidefault set lingua =" & CInt(listbox2(0, annulla).Value.ToString) & "  where id =0"
+        Dim riga As Integer = listbox2.CurrentCell.RowIndex
+        Dim sql As String = "update datidefault set lingua =" & CInt(listbox2(0, riga).Value.ToString) & "  where id =0"
         eseguicommad(sql)
-        caricalingua(CInt(listbox2(0, annulla).Value.ToString))
+        caricalingua(CInt(listbox2(0, riga).Value.ToString))
         MsgBox("Language selected")
         Me.Close()
         Me.Dispose()
@@ -66,8 +66,8 @@ Public Class struttura
 
     Private Sub Button1_Click(sender As System.Object, e As System.EventArgs) Handles Button1.Click
         Dim id As String
-        Dim annulla As Integer = listbox2.CurrentCell.RowIndex
-        id = listbox2(0, annulla).Value.ToString
+        Dim riga As Integer = listbox2.CurrentCell.RowIndex
+        id = listbox2(0, riga).Value.ToString
 
         ' The id reaches modifystruct through its idlingua text box before the dialog opens.
         modifystruct.idlingua.Text = id
@@ -89,23 +89,23 @@ Public Class struttura
     End Sub
 
     Private Sub Button4_Click(sender As System.Object, e As System.EventArgs) Handles Button4.Click
-        Dim annulla As Integer = listbox2.CurrentCell.RowIndex
+        Dim riga As Integer = listbox2.CurrentCell.RowIndex
         ' Id 0 is the English row and can never be deleted.
-        If CInt(listbox2(0, annulla).Value.ToString) = 0 Then
+        If CInt(listbox2(0, riga).Value.ToString) = 0 Then
             MsgBox("English version can't be deleted!")
             Exit Sub
         End If
-        If MsgBox("Are you sure to delete this version: " & listbox2(1, annulla).Value.ToString, MsgBoxStyle.YesNo, "Confirm") = MsgBoxResult.Yes Then
+        If MsgBox("Are you sure to delete this version: " & listbox2(1, riga).Value.ToString, MsgBoxStyle.YesNo, "Confirm") = MsgBoxResult.Yes Then
 
             Dim stringa As String
             ' Deleting the active language first switches the default back to 0, so datidefault
             ' never keeps a deleted id.
-            If leggidefault(1).ToString = listbox2(0, annulla).Value.ToString Then
+            If leggidefault(1).ToString = listbox2(0, riga).Value.ToString Then
                 stringa = "update datidefault set lingua =0  where id =0"
                 eseguicommad(stringa)
                 caricalingua(0)
             End If
-            stringa = "delete from struttura where id =" & CInt(listbox2(0, annulla).Value.ToString)
+            stringa = "delete from struttura where id =" & CInt(listbox2(0, riga).Value.ToString)
             eseguicommad(stringa)
             MsgBox("Language deleted")
             caricagrid()
